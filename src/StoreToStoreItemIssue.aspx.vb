@@ -1,0 +1,33 @@
+Namespace ASP
+    Partial Public Class pharmacystore_storetostoreitemissue_aspx
+        Inherits Global.PharmacyStore_StoreToStoreItemIssue
+
+        Private Shared __stringResource As Object
+        Private Shared __fileDependencies As Object
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Protected Overrides Sub FrameworkInitialize()
+            MyBase.FrameworkInitialize()
+            ' Set before building the control tree, which writes literal markup from this string
+            ' resource.
+            Me.SetStringResourcePointer(__stringResource, 0)
+            __BuildControlTree(Me)
+            AddWrappedFileDependencies(__fileDependencies)
+            ' Only marks the request collections; unsafe values raise an error when they are read
+            ' later.
+            Request.ValidateInput()
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Public Overrides Function GetTypeHashCode() As Integer
+            ' Keep constant: page view state is checked against this hash.
+            Dim hashCode As Integer = 1288095766
+            Return hashCode
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Public Overrides Sub ProcessRequest(ByVal context As System.Web.HttpContext)
+            MyBase.ProcessRequest(context)
+        End Sub
+    End Class
+End Namespace
