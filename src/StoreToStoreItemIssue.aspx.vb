@@ -5,6 +5,17 @@ Namespace ASP
         Private Shared __stringResource As Object
         Private Shared __fileDependencies As Object
 
+        Public Sub New()
+            If __stringResource Is Nothing Then
+                __stringResource = ReadStringResource()
+                __fileDependencies = GetWrappedFileDependencies(New String() {"~/PharmacyStore/StoreToStoreItemIssue.aspx"})
+            End If
+        End Sub
+
+        Private Sub __BuildControlTree(ByVal __ctrl As pharmacystore_storetostoreitemissue_aspx)
+            __ctrl.Controls.Add(CreateResourceBasedLiteralControl(0, 113, True))
+        End Sub
+
         <System.Diagnostics.DebuggerNonUserCode>
         Protected Overrides Sub FrameworkInitialize()
             MyBase.FrameworkInitialize()

@@ -1,0 +1,3 @@
+Public Class PharmacyStore_StoreToStoreItemIssue
+    Inherits System.Web.UI.Page
+End Class
