@@ -32,8 +32,7 @@ Namespace ASP
         <System.Diagnostics.DebuggerNonUserCode>
         Public Overrides Function GetTypeHashCode() As Integer
             ' Keep constant: page view state is checked against this hash.
-            Dim hashCode As Integer = 1288095766
-            Return hashCode
+            Return 1288095766
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode>
